@@ -221,7 +221,7 @@ Public Class SqlEngine
             Case TypeOf statement Is InsertStatement
                 Dim s = CType(statement, InsertStatement).InsertSpecification
                 Dim table = q.UseTable(s.Target)
-                Dim names = s.Columns.Select(Function(c) Quote(c.MultiPartIdentifier.Identifiers.Last().Value))
+                Dim names = s.Columns.Select(Function(c) q.Expression(c, Nothing)).ToList()
                 Dim rows = CType(s.InsertSource, ValuesInsertSource).RowValues.Select(
                     Function(r) "(" & String.Join(", ", r.ColumnValues.Select(Function(e) q.Expression(e, Nothing))) & ")").ToList()
                 Dim sql = "INSERT INTO " & Quote(table) & If(names.Any(), " (" & String.Join(", ", names) & ")", "") & " VALUES " & String.Join(", ", rows)
@@ -230,7 +230,7 @@ Public Class SqlEngine
                 Dim s = CType(statement, UpdateStatement).UpdateSpecification
                 Dim table = q.UseTable(s.Target)
                 Dim sets = s.SetClauses.Cast(Of AssignmentSetClause)().Select(
-                    Function(c) Quote(c.Column.MultiPartIdentifier.Identifiers.Last().Value) & " = " & q.Expression(c.NewValue, Nothing)).ToList()
+                    Function(c) q.Expression(c.Column, Nothing) & " = " & q.Expression(c.NewValue, Nothing)).ToList()
                 Dim sql = "UPDATE " & Quote(table) & " SET " & String.Join(", ", sets) & q.Where(s.WhereClause)
                 Done(&HC5, Command(sql, q.Bind).ExecuteNonQuery(), scope, results)
             Case TypeOf statement Is DeleteStatement
