@@ -177,14 +177,17 @@ Public Class JobTests
                                                   f.chkSignatory.Checked = True
                                                   enabled.Add(f.txt_SigName.Enabled)
                                                   f.chkSigAccredited.Checked = True
+                                                  f.chkSigAccredited.Checked = False
+                                                  enabled.Add(f.txt_SigName.Enabled)
+                                                  f.chkSigAccredited.Checked = True
                                                   f.chkSignatory.Checked = False
                                                   enabled.Add(f.txt_SigName.Enabled)
                                                   f.chkSigAccredited.Checked = False
-                                                  enabled.Add(f.txt_SigName.Enabled And f.lbl_Sig.Enabled)
+                                                  enabled.Add(f.txt_SigName.Enabled Or f.lbl_Sig.Enabled)
                                                   f.Close()
                                               End Sub),
                       Harness.On(Of Form1)(Sub(f) f.Close()))
-        Assert.Equal({False, True, True, False}, enabled)
+        Assert.Equal({False, True, True, True, False}, enabled)
     End Sub
 
     <Fact>
