@@ -106,17 +106,18 @@ Public Class Harness
 
     ''' <summary>
     ''' Runs the form on a thread of its own as Application.Run does; the steps act in order on the window
-    ''' on top, and message boxes are noted in Messages and closed. A step that waits 30 s fails the run.
+    ''' on top, and message boxes are noted in Messages and closed. A step that waits 30 s, or that never
+    ''' comes because the form closed first, fails the run.
     ''' </summary>
     Public Sub Run(start As Func(Of Form), ParamArray steps As [Step]())
         Dim failure As Exception = Nothing
+        Dim index = 0
         Dim fail = Sub(ex As Exception)
                        failure = ex
                        Application.ExitThread()
                    End Sub
         Dim ui As New Thread(
             Sub()
-                Dim index = 0
                 Dim since = DateTime.Now
                 Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
                 AddHandler timer.Tick,
@@ -150,5 +151,6 @@ Public Class Harness
         ui.Start()
         ui.Join()
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+        Assert.True(index = steps.Length, "The program closed before step " & index & ".")
     End Sub
 End Class
