@@ -401,19 +401,13 @@ Public Class SqlEngine
             Select Case True
                 Case TypeOf b Is BooleanComparisonExpression
                     Dim c = CType(b, BooleanComparisonExpression)
-                    Dim op = New Dictionary(Of BooleanComparisonType, String) From {
-                        {BooleanComparisonType.Equals, "="}, {BooleanComparisonType.NotEqualToBrackets, "<>"},
-                        {BooleanComparisonType.NotEqualToExclamation, "<>"}, {BooleanComparisonType.GreaterThan, ">"},
-                        {BooleanComparisonType.LessThan, "<"}, {BooleanComparisonType.GreaterThanOrEqualTo, ">="},
-                        {BooleanComparisonType.LessThanOrEqualTo, "<="}}(c.ComparisonType)
-                    Return Expression(c.FirstExpression, Nothing) & " " & op & " " & Expression(c.SecondExpression, Nothing)
+                    If c.ComparisonType <> BooleanComparisonType.Equals Then Exit Select
+                    Return Expression(c.FirstExpression, Nothing) & " = " & Expression(c.SecondExpression, Nothing)
                 Case TypeOf b Is BooleanBinaryExpression
                     Dim c = CType(b, BooleanBinaryExpression)
                     Return Predicate(c.FirstExpression) & If(c.BinaryExpressionType = BooleanBinaryExpressionType.And, " AND ", " OR ") & Predicate(c.SecondExpression)
                 Case TypeOf b Is BooleanParenthesisExpression
                     Return "(" & Predicate(CType(b, BooleanParenthesisExpression).Expression) & ")"
-                Case TypeOf b Is BooleanNotExpression
-                    Return "NOT " & Predicate(CType(b, BooleanNotExpression).Expression)
                 Case TypeOf b Is BooleanIsNullExpression
                     Dim c = CType(b, BooleanIsNullExpression)
                     Return Expression(c.Expression, Nothing) & If(c.IsNot, " IS NOT NULL", " IS NULL")
@@ -444,8 +438,6 @@ Public Class SqlEngine
                 Case TypeOf e Is BinaryLiteral
                     type = New SqlType("varbinary", 8000)
                     Return "x'" & CType(e, BinaryLiteral).Value.Substring(2) & "'"
-                Case TypeOf e Is NullLiteral
-                    Return "NULL"
                 Case TypeOf e Is VariableReference
                     Dim v = Find(CType(e, VariableReference).Name)
                     type = v.Type
@@ -454,15 +446,8 @@ Public Class SqlEngine
                     Return "(" & Expression(CType(e, ParenthesisExpression).Expression, type) & ")"
                 Case TypeOf e Is BinaryExpression
                     Dim b = CType(e, BinaryExpression)
-                    Dim op = New Dictionary(Of BinaryExpressionType, String) From {
-                        {BinaryExpressionType.Add, " + "}, {BinaryExpressionType.Subtract, " - "},
-                        {BinaryExpressionType.Multiply, " * "}, {BinaryExpressionType.Divide, " / "}}(b.BinaryExpressionType)
-                    Return Expression(b.FirstExpression, type) & op & Expression(b.SecondExpression, Nothing)
-                Case TypeOf e Is ScalarSubquery
-                    Dim result As New List(Of Column)
-                    Dim sql = SelectSql(CType(CType(e, ScalarSubquery).QueryExpression, QuerySpecification), result)
-                    type = result(0).Type
-                    Return "(" & sql & ")"
+                    If b.BinaryExpressionType <> BinaryExpressionType.Add Then Exit Select
+                    Return Expression(b.FirstExpression, type) & " + " & Expression(b.SecondExpression, Nothing)
                 Case TypeOf e Is FunctionCall
                     Return FunctionSql(CType(e, FunctionCall), type)
             End Select
@@ -481,8 +466,8 @@ Public Class SqlEngine
                 Case "COUNT"
                     type = New SqlType("int")
                     Return "COUNT(" & Expression(f.Parameters(0), Nothing) & ")"
-                Case "MAX", "MIN"
-                    Return name & "(" & Expression(f.Parameters(0), type) & ")"
+                Case "MAX"
+                    Return "MAX(" & Expression(f.Parameters(0), type) & ")"
                 Case "HASHBYTES"
                     ' SQL Server hashes the value's own bytes: code page 1252 for varchar, UTF-16 for nvarchar.
                     type = New SqlType("varbinary", 8000)
