@@ -21,6 +21,7 @@ Public Class Form1
         If loadSettings() = False Then
             MsgBox("An error occurred while loading connection settings, application is closing")
             Application.Exit()
+            Return
         End If
 
         Check_UserDB()
@@ -31,6 +32,7 @@ Public Class Form1
 
         If Globals.loggedin = False Then
             Application.Exit()
+            Return
         End If
 
         Me.UserDBTableAdapter.Fill(Me.ProCalDataSet.UserDB)
@@ -183,6 +185,7 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        If Globals.loggedin = False Then Return
         Dim totalnumrows As Integer = Logins_HistoryTableAdapter1.getLoginsHistoryNum
 
         Logins_HistoryTableAdapter1.Insert(totalnumrows + 1, Globals.userID, "Logged Out", "User Editor Utility", Now)
