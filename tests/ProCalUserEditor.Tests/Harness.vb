@@ -107,10 +107,11 @@ Public Class Harness
     ''' <summary>
     ''' Runs the form on a thread of its own as Application.Run does; the steps act in order on the window
     ''' on top, and message boxes are noted in Messages and closed. A step that waits 30 s, or that never
-    ''' comes because the form closed first, fails the run.
+    ''' comes because the form closed first, fails the run; so do an exception that the program leaves
+    ''' to the message loop and a program that still runs after 90 s.
     ''' </summary>
     Public Sub Run(start As Func(Of Form), ParamArray steps As [Step]())
-        Dim failure As Exception = Nothing
+        Dim failure As Exception = Nothing, thrown As Exception = Nothing
         Dim index = 0
         Dim fail = Sub(ex As Exception)
                        failure = ex
@@ -143,14 +144,20 @@ Public Class Harness
                             fail(New TimeoutException("Step " & index & " still waits; on top: " & top.Text))
                         End If
                     End Sub
+                ' An exception that the program leaves to the message loop fails the run once it ends.
+                Dim unhandled As ThreadExceptionEventHandler = Sub(sender, e) thrown = If(thrown, e.Exception)
+                AddHandler Application.ThreadException, unhandled
                 timer.Start()
                 Application.Run(start())
                 timer.Stop()
+                RemoveHandler Application.ThreadException, unhandled
             End Sub)
         ui.SetApartmentState(ApartmentState.STA)
+        ui.IsBackground = True
         ui.Start()
-        ui.Join()
+        If Not ui.Join(TimeSpan.FromSeconds(90)) Then Throw New TimeoutException("The program still runs after 90 s.")
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+        If thrown IsNot Nothing Then Throw New Exception("Unhandled: " & thrown.Message, thrown)
         Assert.True(index = steps.Length, "The program closed before step " & index & ".")
     End Sub
 End Class
