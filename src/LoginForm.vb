@@ -55,7 +55,7 @@ Public Class LoginForm
         ' HASHBYTES hashes the single-byte varchar bytes here; sending NVarChar would give a
         ' different hash, so stored passwords would not match.
         command.Parameters.Add("@loginPassword", SqlDbType.VarChar).Value = txtPassword.Text
-        command.Parameters.Add("@loginName", SqlDbType.NVarChar).Value = cboUserName.SelectedItem.ToString
+        command.Parameters.Add("@loginName", SqlDbType.NVarChar).Value = Convert.ToString(cboUserName.SelectedItem)
         constring.Open()
 
         command.CommandTimeout = 500

@@ -50,10 +50,14 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub WrongPasswordIsRefusedAndWritesNoLogin()
+    Public Sub NoUserOrAWrongPasswordIsRefusedAndWritesNoLogin()
         h.AddUser(1, "admin", "ADMINISTRATOR", True, "right")
         Dim stillAsking = False
         h.Run(Function() New Form1(),
+              Harness.On(Of LoginForm)(Sub(f)
+                                           f.txtPassword.Text = "right"
+                                           f.btnLogIn.PerformClick()
+                                       End Sub),
               Harness.On(Of LoginForm)(Sub(f)
                                            f.cboUserName.SelectedItem = "admin"
                                            f.txtPassword.Text = "wrong"
@@ -63,7 +67,7 @@ Public Class RuleTests
                                            stillAsking = True
                                            f.Close()
                                        End Sub))
-        Assert.Equal({"Incorrect Username / Password, please try again"}, h.Messages)
+        Assert.Equal({"Incorrect Username / Password, please try again", "Incorrect Username / Password, please try again"}, h.Messages)
         Assert.True(stillAsking)
         Assert.False(Globals.loggedin)
         Assert.Equal(0, h.Query("SELECT COUNT(*) FROM Logins_History WHERE Event = N'User Logged In'").Rows(0)(0))
