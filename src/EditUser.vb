@@ -136,6 +136,7 @@ Public Class EditUser
             UserDBTableAdapter1.InsertQuery(nextuserid.Value, txtUserName.Text, txtTitle.Text, txtFirstName.Text, txtLastName.Text, cboUserLevel.SelectedItem.ToString(), txtEmail.Text, txtPhoneNumber.Text, txtExtension.Text, chkSigAccredited.CheckState, chkSignatory.CheckState, chkUserActive.CheckState, Now.Date.ToString, False, True, txt_SigName.Text)
         Catch ex As Exception
             MsgBox("An erorr occurred while saving new user")
+            Exit Sub
         End Try
         Dim getpassword As New PasswordCreation
         ' Mode 1 is the instance read for savedPassword. Mode 0 below is read for ReminderQuestion
@@ -143,10 +144,13 @@ Public Class EditUser
         getpassword.getMode = 1
         getpassword.ShowDialog()
         Dim savedpassword As String = getpassword.savedPassword
+        getpassword.Dispose()
         Try
             UserDBTableAdapter1.UpdatePassword(savedpassword, nextuserid.Value)
         Catch ex As Exception
-            MsgBox("whoops")
+            MsgBox("An error occurred while saving the new user's password: " + ex.Message)
+            Me.Close()
+            Exit Sub
         End Try
         Dim getquestion As New PasswordCreation
         Dim reminderQuestion As String
@@ -155,6 +159,7 @@ Public Class EditUser
         getquestion.ShowDialog()
         reminderQuestion = getquestion.ReminderQuestion
         reminderphrase = getquestion.ReminderPhrase
+        getquestion.Dispose()
         ' The ID stays 1 when getNextID throws or returns no value, because reading .Value on an
         ' empty Nullable raises InvalidOperationException, which is swallowed below.
         Dim resetid As Integer = 1
