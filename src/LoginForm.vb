@@ -47,16 +47,15 @@ Public Class LoginForm
     '
     Private Sub btnLogIn_Click(sender As Object, e As EventArgs) Handles btnLogIn.Click
         Dim ResponseMessage As Boolean = False
-        Dim Builder As New SqlConnectionStringBuilder
-        Dim constring As New SqlConnection(My.Settings("ProCalConnectionString"))
+        Dim conn As New SqlConnection(My.Settings("ProCalConnectionString"))
         ' The password is hashed on the server with SHA2_512 and only the hash reaches uspLogin,
         ' which sends its verdict back as a one-column result.
-        Dim command As SqlCommand = New SqlCommand("DECLARE @responseMessage nvarchar(250), @hash varbinary(64) set @hash = HASHBYTES('SHA2_512',@loginPassword)EXEC dbo.uspLogin @pLoginName = @loginName,@pPassword = @hash,@responseMessage = @responseMessage OUTPUT SELECT  @responseMessage as N'@responseMessage'") With {.Connection = constring, .CommandType = CommandType.Text}
+        Dim command As SqlCommand = New SqlCommand("DECLARE @responseMessage nvarchar(250), @hash varbinary(64) set @hash = HASHBYTES('SHA2_512',@loginPassword)EXEC dbo.uspLogin @pLoginName = @loginName,@pPassword = @hash,@responseMessage = @responseMessage OUTPUT SELECT  @responseMessage as N'@responseMessage'") With {.Connection = conn, .CommandType = CommandType.Text}
         ' HASHBYTES hashes the single-byte varchar bytes here; sending NVarChar would give a
         ' different hash, so stored passwords would not match.
         command.Parameters.Add("@loginPassword", SqlDbType.VarChar).Value = txtPassword.Text
         command.Parameters.Add("@loginName", SqlDbType.NVarChar).Value = Convert.ToString(cboUserName.SelectedItem)
-        constring.Open()
+        conn.Open()
 
         command.CommandTimeout = 500
         Dim dr As SqlDataReader = command.ExecuteReader
@@ -67,7 +66,7 @@ Public Class LoginForm
         Loop
         dr.Close()
 
-        constring.Close()
+        conn.Close()
         If ResponseMessage Then
             Globals.username = cboUserName.SelectedItem.ToString
             Globals.loggedin = True
